@@ -47,7 +47,7 @@ Partial Class SplashScreen1
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.TransparencyKey = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(31, Byte), Integer))
-        AddHandler Me.Load, New System.EventHandler(AddressOf Me.SplashScreen1_Load_1)
+        AddHandler Me.Load, New System.EventHandler(AddressOf Me.SplashScreen1_Load)
         Me.ResumeLayout(False)
 
     End Sub

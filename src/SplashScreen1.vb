@@ -9,7 +9,7 @@ Public NotInheritable Partial Class SplashScreen1
 
     End Sub
 
-    Private Sub SplashScreen1_Load_1(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SplashScreen1_Load(ByVal sender As Object, ByVal e As System.EventArgs)
         adjustForm()
     End Sub
 

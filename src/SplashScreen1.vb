@@ -22,18 +22,16 @@ Public NotInheritable Partial Class SplashScreen1
         Dim height As Single = Me.Size.Height
         ' Each arc's 15 by 15 box gives corners of radius 7.5.
         Dim curveSize As Single = 15.0!
-        Dim curveSize2 As Single = 15.0!
 
         ' Build the path
-        path.AddArc(left, top, curveSize, curveSize2, 180, 90)
-        path.AddArc(width - curveSize, top, curveSize, curveSize2, 270, 90)
-        path.AddArc(width - curveSize, height - curveSize2, curveSize, curveSize2, 0, 90)
-        path.AddArc(left, height - curveSize2, curveSize, curveSize2, 90, 90)
+        path.AddArc(left, top, curveSize, curveSize, 180, 90)
+        path.AddArc(width - curveSize, top, curveSize, curveSize, 270, 90)
+        path.AddArc(width - curveSize, height - curveSize, curveSize, curveSize, 0, 90)
+        path.AddArc(left, height - curveSize, curveSize, curveSize, 90, 90)
         path.CloseAllFigures()
 
         ' Set the resulting path as the form's region.
-        Dim formRegion = New Region(path)
-        Me.Region = formRegion
+        Me.Region = New Region(path)
         path.Dispose()
     End Sub
 End Class

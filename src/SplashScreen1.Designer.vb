@@ -28,7 +28,7 @@ Partial Class SplashScreen1
         '
         Me.timer1.Enabled = True
         Me.timer1.Interval = 5000
-        AddHandler Me.timer1.Tick, New System.EventHandler(AddressOf Me.timer1_Tick)
+        AddHandler Me.timer1.Tick, AddressOf Me.timer1_Tick
         '
         'SplashScreen1
         '
@@ -46,8 +46,8 @@ Partial Class SplashScreen1
         Me.Name = "SplashScreen1"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.TransparencyKey = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(31, Byte), Integer))
-        AddHandler Me.Load, New System.EventHandler(AddressOf Me.SplashScreen1_Load)
+        Me.TransparencyKey = System.Drawing.Color.FromArgb(0, 255, 31)
+        AddHandler Me.Load, AddressOf Me.SplashScreen1_Load
         Me.ResumeLayout(False)
 
     End Sub
